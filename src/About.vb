@@ -1,0 +1,8 @@
+Public Class About
+    Private Sub About_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Me.Text = "About " & My.Application.Info.Title
+        lTitle.Text = My.Application.Info.Title
+        lVersion.Text = "Version " & My.Application.Info.Version.ToString
+        lCopyright.Text = My.Application.Info.Copyright
+    End Sub
+End Class

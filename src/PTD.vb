@@ -1,0 +1,3 @@
+Public Class PTD
+
+End Class

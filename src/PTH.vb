@@ -1,0 +1,3 @@
+Public Class PTH
+
+End Class

@@ -1,0 +1,3 @@
+Public Class PTJ
+
+End Class

@@ -109,7 +109,7 @@ Public Class AppTests
         ptt.lbFiles.Items.AddRange({Pdf("a"), Pdf("b")})
         Assert.Equal({"2 of 2 file(s) converted."}, Answering({"OK"}, AddressOf ptt.bConvert.PerformClick))
         For Each name In {"a.txt", "b.txt"}
-            Assert.Equal("First page" & vbCrLf & "Tom & Jerry <1>" & vbCrLf & "Second page", Output(name))
+            Assert.Equal("First page" & vbCrLf & "Tom & Jerry <1>" & vbCrLf & "Second page" & vbCrLf & "{\} é", Output(name))
         Next
     End Sub
 
@@ -126,4 +126,68 @@ Public Class AppTests
         Assert.False(File.Exists(Path.Combine(work, "broken.txt")))
         Assert.True(File.Exists(Path.Combine(work, "a.txt")))
     End Sub
+
+    <Fact>
+    Public Sub PdfToWordWritesRtfWithPageBreaksAsDocAndRtf()
+        Dim ptd = Converter(main.bPTD)
+        ptd.lbFiles.Items.Add(Pdf("a"))
+        For Each outputFormat In {"DOC", "RTF"}
+            ptd.cbFormat.SelectedItem = outputFormat
+            Assert.Equal({"1 of 1 file(s) converted."}, Answering({"OK"}, AddressOf ptd.bConvert.PerformClick))
+            Dim rtf = Output("a." & outputFormat.ToLower)
+            Assert.StartsWith("{\rtf1", rtf)
+            Assert.Contains("First page\par" & vbCrLf & "Tom & Jerry <1>\par" & vbCrLf & "\page" & vbCrLf & "Second page\par" & vbCrLf & "\{\\\} \u233?\par", rtf)
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub PdfToHtmlWritesEachPageEncodedInOrder()
+        Dim pth = Converter(main.bPTH)
+        pth.lbFiles.Items.Add(Pdf("a"))
+        Assert.Equal({"1 of 1 file(s) converted."}, Answering({"OK"}, AddressOf pth.bConvert.PerformClick))
+        Dim html = Output("a.html")
+        Assert.Contains("<title>a.pdf</title>", html)
+        Assert.Matches("(?s)>First page\r\nTom &amp; Jerry &lt;1&gt;</div>.*>Second page\r\n", html)
+    End Sub
+
+    <Fact>
+    Public Sub PdfToJpgRendersEveryPageOnWhiteThroughSystemDrawingPcxAndTga()
+        Dim ptj = Converter(main.bPTJ)
+        ptj.lbFiles.Items.Add(Pdf("a"))
+        For Each outputFormat In {"PNG", "PCX", "TGA"}
+            ptj.cbFormat.SelectedItem = outputFormat
+            Assert.Equal({"1 of 1 file(s) converted."}, Answering({"OK"}, AddressOf ptj.bConvert.PerformClick))
+        Next
+        For Each page In {"a_1.", "a_2."}
+            Using png As New Drawing.Bitmap(Path.Combine(work, page & "png"))
+                Assert.Equal(New Drawing.Size(600, 800), png.Size)
+            End Using
+            Dim tga = File.ReadAllBytes(Path.Combine(work, page & "tga"))
+            Assert.Equal({600, 800}, {BitConverter.ToInt16(tga, 12), BitConverter.ToInt16(tga, 14)})
+            Dim pixels = tga.Skip(18).ToArray()
+            Assert.Equal({255, 255, 255}, pixels.Take(3).Select(Function(b) CInt(b)))
+            Assert.Contains(pixels, Function(b) b < 64)
+            Assert.True(PcxPixels(File.ReadAllBytes(Path.Combine(work, page & "pcx"))).SequenceEqual(pixels))
+        Next
+        Assert.Equal(6, Directory.GetFiles(work, "a_*").Length)
+    End Sub
+
+    ' Decodes a 24-bit PCX file's run-length encoded planes to BGR pixels, top row first.
+    Private Shared Function PcxPixels(ByVal pcx As Byte()) As Byte()
+        Dim w = BitConverter.ToInt16(pcx, 8) + 1, h = BitConverter.ToInt16(pcx, 10) + 1, lineBytes = BitConverter.ToInt16(pcx, 66)
+        Dim planes As New List(Of Byte), i = 128
+        Do While i < pcx.Length
+            Dim count = If(pcx(i) >= 192, pcx(i) - 192, 1)
+            If pcx(i) >= 192 Then i += 1
+            planes.AddRange(Enumerable.Repeat(pcx(i), count))
+            i += 1
+        Loop
+        Dim bgr(w * h * 3 - 1) As Byte
+        For p = 0 To w * h - 1
+            For c = 0 To 2
+                bgr(p * 3 + c) = planes(((p \ w) * 3 + 2 - c) * lineBytes + p Mod w)
+            Next
+        Next
+        Return bgr
+    End Function
 End Class

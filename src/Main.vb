@@ -1,8 +1,7 @@
 Partial Public Class Main
     Private Sub Buttons_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bPTD.Click, bPTT.Click, bPTH.Click, bPTJ.Click
-        ' Errors are trapped only when the start path does not end in "Debug". Elsewhere a failing
-        ' statement is skipped and the next one runs, and every handler here follows the same
-        ' rule.
+        ' Unless the start path ends in "Debug", where errors are raised, a failing statement is
+        ' skipped and the next one runs. Every handler here follows the same rule.
         If Not Declarer.startPath Like "*Debug" Then : On Error Resume Next : End If
         Select Case DirectCast(sender, Control).Name
             Case "bPTJ"

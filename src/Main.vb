@@ -75,7 +75,7 @@ Partial Public Class Main
         If Not Declarer.startPath Like "*Debug" Then : On Error Resume Next : End If
 
         ' Hide the menu first so it does not stay drawn over the wait prompt or the opened dialog.
-        cmsHelp.Visible = 0
+        cmsHelp.Visible = False
         Select Case e.ClickedItem.Name
             Case "tsmiHHelp"
                 Shell("explorer ""http://vendor.example/p/pdf-to-all/help.htm""", AppWinStyle.NormalFocus)
@@ -106,7 +106,7 @@ Partial Public Class Main
 
     Private Sub cmsLicense_ItemClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs) Handles cmsLicense.ItemClicked
         If Not Declarer.startPath Like "*Debug" Then : On Error Resume Next : End If
-        cmsLicense.Visible = 0
+        cmsLicense.Visible = False
         Select Case e.ClickedItem.Name
             Case "tsmiLBuy"
                 SelfService.Purchase()
@@ -156,8 +156,8 @@ Partial Public Class Main
     Private Sub WaitPrompt(ByVal prompt As String)
         If Not Declarer.startPath Like "*Debug" Then : On Error Resume Next : End If
         With Me
-            .Enabled = 0
-            .lProgress.Visible = 1
+            .Enabled = False
+            .lProgress.Visible = True
             .lProgress.Text = prompt
             ' Centers the label. With the designer sizes the X position is (645 - 311) / 2 = 167.
             .lProgress.Location = New Point((.ClientSize.Width - .lProgress.Width) / 2, (.ClientSize.Height - .lProgress.Height) / 2)
@@ -171,8 +171,8 @@ Partial Public Class Main
     Private Sub AfterPrompt()
         If Not Declarer.startPath Like "*Debug" Then : On Error Resume Next : End If
         With Me
-            .lProgress.Visible = 0
-            .Enabled = 1
+            .lProgress.Visible = False
+            .Enabled = True
         End With
     End Sub
 
